@@ -39,7 +39,7 @@ Public Class Customer
         Get
             ' The & operator treats Nothing as an empty string, so a missing name still yields a
             ' path; Joe Smith gives "JoeSmith.png".
-            Return "" & FirstName & LastName & ".png"
+            Return FirstName & LastName & ".png"
         End Get
     End Property
 
@@ -58,7 +58,7 @@ Public Class Customer
 
     Public ReadOnly Property PhotoUri4() As String
         Get
-            Return "" & FirstName & LastName
+            Return FirstName & LastName
         End Get
     End Property
 
